@@ -1,5 +1,3 @@
-Imports System.Threading
-
 Public Class ContactTests
     <Fact>
     Public Sub AfterTheFifthTickTheWebFormTakesThePlaceOfTheConnectingLabel()

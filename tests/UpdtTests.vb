@@ -1,6 +1,3 @@
-Imports System.Net
-Imports System.Threading
-
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 Public Class UpdtTests

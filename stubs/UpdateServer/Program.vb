@@ -1,9 +1,6 @@
 ' Stand-in for the update server that updt downloads its text from: it serves the files of a folder
 ' at the request's path (404 where there is none) on a port on 127.0.0.1. A run reaches it through
 ' http_proxy=http://127.0.0.1:PORT, so the program's own URL stays as it is.
-Imports System.Net
-Imports System.Net.Sockets
-
 Public Module Program
     Sub Main(args As String())
         Dim port As Integer = If(args.Length > 1, CInt(args(1)), 8080)
