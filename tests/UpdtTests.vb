@@ -45,17 +45,28 @@ Public Class UpdtTests
         End Using
     End Sub
 
+    ' The updater lies beside the running program (here the test host), and is found there from
+    ' another working folder.
     <Fact>
     Public Sub UpdateNowStartsTheUpdater()
         Dim exited As Boolean
+        Dim ownFolder As String = Environment.CurrentDirectory
+        Dim updater As String = IO.Path.Combine(Application.StartupPath, "Update - Hotspoter.exe")
+        IO.File.Copy(IO.Path.Combine(ownFolder, "Update - Hotspoter.exe"), updater, True)
         Using form As updt.Form1 = Show("Version 6 is out", exited)
-            IO.File.Delete("updater.log")
-            form.Button5.PerformClick()
-            For wait As Integer = 1 To 100
-                If IO.File.Exists("updater.log") Then Exit For
-                Thread.Sleep(100)
-            Next
-            Assert.StartsWith("Updater started", IO.File.ReadAllText("updater.log"))
+            Environment.CurrentDirectory = Folder
+            Try
+                IO.File.Delete("updater.log")
+                form.Button5.PerformClick()
+                For wait As Integer = 1 To 100
+                    If IO.File.Exists("updater.log") Then Exit For
+                    Thread.Sleep(100)
+                Next
+                Assert.StartsWith("Updater started", IO.File.ReadAllText("updater.log"))
+            Finally
+                Environment.CurrentDirectory = ownFolder
+                IO.File.Delete(updater)
+            End Try
         End Using
     End Sub
 

@@ -35,6 +35,6 @@ Public Class Form1
         Me.Cursor = Cursors.Default
     End Sub
     Private Sub Button5_Click(sender As Object, e As EventArgs) Handles Button5.Click
-        Process.Start("Update - Hotspoter.exe")
+        Process.Start(System.IO.Path.Combine(Application.StartupPath, "Update - Hotspoter.exe"))
     End Sub
 End Class
