@@ -8,8 +8,9 @@ Public Class Form1
         Application.DoEvents()
         'download file
         Try
-            Dim ItemDownloader As New System.Net.WebClient
-            ItemDownloader.DownloadFile("http://updates.example/app/5/update.txt", Path)
+            Using ItemDownloader As New System.Net.WebClient
+                ItemDownloader.DownloadFile("http://updates.example/app/5/update.txt", Path)
+            End Using
         Catch ex As Exception
             ' Exit returns and this method keeps running, so the Exists check below still guards
             ' the read.
