@@ -1,6 +1,5 @@
 Public Class Form1
 
-    Inherits System.Windows.Forms.Form
     Dim i As Integer = 0
     Dim a As Boolean
 
