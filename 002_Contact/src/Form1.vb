@@ -1,7 +1,6 @@
 Public Class Form1
 
     Dim i As Integer = 0
-    Dim a As Boolean
 
 
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
@@ -12,8 +11,7 @@ Public Class Form1
         If i = 2 Then
 
 
-            a = IsConnectionAvailable()
-            If a = False Then
+            If IsConnectionAvailable() = False Then
                 noint.Show()
                 Me.Hide()
                 ' Stopping here keeps tick 5 from revealing the form on this hidden window.
