@@ -1,14 +1,14 @@
 Public Class Form1
 
-    Dim i As Integer = 0
+    Dim ticks As Integer = 0
 
 
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
-        i = i + 1
+        ticks = ticks + 1
 
         ' With the 1000 ms interval, the network check runs about 2 seconds in and the form
         ' appears at about 5.
-        If i = 2 Then
+        If ticks = 2 Then
 
 
             If IsConnectionAvailable() = False Then
@@ -22,7 +22,7 @@ Public Class Form1
         End If
 
 
-        If i = 5 Then
+        If ticks = 5 Then
 
             MetroLabel2.Visible = False
             MetroProgressBar1.Visible = False
